@@ -136,6 +136,7 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Randomize()
         ColoRan()
     End Sub
 

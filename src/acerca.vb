@@ -1,0 +1,3 @@
+Public Class acerca
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ayuda
+
+End Class
