@@ -73,7 +73,6 @@ Public Class PPTTests
 
     <Fact>
     Public Sub CadaParDeEleccionesDaElVeredictoDeLasReglas()
-        Dim vistos As New HashSet(Of String)
         Dim pares As New HashSet(Of String)
         Using f As New Form1()
             f.Show()
@@ -83,15 +82,13 @@ Public Class PPTTests
                 Clic(cajas(jugada Mod 3))
                 Dim tu = f.Label2.Text
                 Assert.Equal(Opciones(jugada Mod 3), tu)
-                Dim texto = Jugar(f).ToUpper()
+                Dim texto = Jugar(f)
                 Dim enemigo = f.Label3.Text.Trim()
-                Assert.Equal(Veredicto(tu, enemigo).ToUpper(), texto)
-                vistos.Add(texto)
+                Assert.Equal(Veredicto(tu, enemigo), texto, ignoreCase:=True)
                 pares.Add(tu & "-" & enemigo)
             Next
         End Using
         Assert.Equal(9, pares.Count)
-        Assert.Equal(3, vistos.Count)
     End Sub
 
     <Fact>
