@@ -72,6 +72,24 @@ Public Class PPTTests
     End Sub
 
     <Fact>
+    Public Sub CadaArranqueDaOtraSerieDeJugadasDeLaMaquina()
+        Dim series As New List(Of String)
+        For arranque = 1 To 2
+            Rnd(-1) ' el generador en el mismo estado fijo, como al abrir el programa
+            Using f As New Form1()
+                f.Show()
+                Dim serie = ""
+                For jugada = 1 To 20
+                    Jugar(f)
+                    serie &= f.Label3.Text.Trim().Substring(0, 1)
+                Next
+                series.Add(serie)
+            End Using
+        Next
+        Assert.NotEqual(series(0), series(1))
+    End Sub
+
+    <Fact>
     Public Sub CadaParDeEleccionesDaElVeredictoDeLasReglas()
         Dim pares As New HashSet(Of String)
         Using f As New Form1()
