@@ -6,12 +6,11 @@ Public Class Form1
     'Valor 1 piedra
     'Valor 2 papel
     'Valor 3 tijera
-    Public opjugador, opmaquina As Integer
     ''' <summary>
     ''' 0 for opjugador means no pick yet.
     ''' </summary>
+    Public opjugador, opmaquina As Integer
     Public randnum As Integer
-    'Funcion para que la maquina elija un numero del 1-3
    
     'Funcion para colores aleatorio
     Private Sub ColoRan()
@@ -62,6 +61,7 @@ Public Class Form1
                 Label5.ForeColor = Color.Lime
         End Select
     End Sub
+    'Funcion para que la maquina elija un numero del 1-3
     Private Sub IA()
         ' Rnd is in [0, 1), so Int(Rnd * 3) is 0 to 2 and the result is 1 to 3. For example, 0.99
         ' * 3 = 2.97, which gives 2, plus 1 makes 3.
