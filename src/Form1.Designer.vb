@@ -29,7 +29,7 @@ Partial Class Form1
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.btninfo = New System.Windows.Forms.Button()
+        Me.btnayuda = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
@@ -96,14 +96,14 @@ Partial Class Form1
         Me.Label5.TabIndex = 13
         Me.Label5.Text = "Tu"
         '
-        'btninfo
+        'btnayuda
         '
-        Me.btninfo.Location = New System.Drawing.Point(12, 0)
-        Me.btninfo.Name = "btninfo"
-        Me.btninfo.Size = New System.Drawing.Size(75, 23)
-        Me.btninfo.TabIndex = 14
-        Me.btninfo.Text = "Ayuda"
-        Me.btninfo.UseVisualStyleBackColor = True
+        Me.btnayuda.Location = New System.Drawing.Point(12, 0)
+        Me.btnayuda.Name = "btnayuda"
+        Me.btnayuda.Size = New System.Drawing.Size(75, 23)
+        Me.btnayuda.TabIndex = 14
+        Me.btnayuda.Text = "Ayuda"
+        Me.btnayuda.UseVisualStyleBackColor = True
         '
         'Button2
         '
@@ -151,7 +151,7 @@ Partial Class Form1
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(463, 327)
         Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.btninfo)
+        Me.Controls.Add(Me.btnayuda)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
@@ -180,7 +180,7 @@ Partial Class Form1
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents btninfo As System.Windows.Forms.Button
+    Friend WithEvents btnayuda As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
 
 End Class

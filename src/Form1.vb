@@ -131,7 +131,7 @@ Public Class Form1
         acerca.Show()
     End Sub
 
-    Private Sub btninfo_Click(sender As System.Object, e As System.EventArgs) Handles btninfo.Click
+    Private Sub btnayuda_Click(sender As System.Object, e As System.EventArgs) Handles btnayuda.Click
         ayuda.Show()
     End Sub
 

@@ -114,7 +114,7 @@ Public Class PPTTests
         Using f As New Form1()
             f.Show()
             For vez = 1 To 2
-                f.btninfo.PerformClick()
+                f.btnayuda.PerformClick()
                 f.Button2.PerformClick()
                 Dim ayudaAbierta = Application.OpenForms.OfType(Of ayuda)().Single()
                 Dim acercaAbierta = Application.OpenForms.OfType(Of acerca)().Single()
